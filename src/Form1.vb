@@ -149,8 +149,10 @@ Public Class Form1
             ElseIf myvar = MsgBoxResult.No Then
 
                 upgrade.ShowDialog(Me)
-                CryptoStuff.EncryptFile(My.Settings.password, myCoolFile, myCoolFileEncryped)
-                Kill(myCoolFile)
+                If File.Exists(myCoolFile) Then
+                    CryptoStuff.EncryptFile(My.Settings.password, myCoolFile, myCoolFileEncryped)
+                    Kill(myCoolFile)
+                End If
                 End
             ElseIf myvar = MsgBoxResult.Cancel Then
 
@@ -270,15 +272,16 @@ Public Class Form1
                 If Me.Text.EndsWith("*") Then
                     Me.Text = "Info Locker"
                 End If
-                End
+                Me.Close()
             ElseIf myvar = MsgBoxResult.No Then
-                End
+                Me.Text = "Info Locker"
+                Me.Close()
             ElseIf myvar = MsgBoxResult.Cancel Then
 
             End If
 
         Else
-            End
+            Me.Close()
         End If
     End Sub
 

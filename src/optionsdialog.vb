@@ -93,6 +93,7 @@ Public Class optionsdialog
             My.Settings.language = "English (Default)"
             seten()
         End If
+        My.Settings.Save()
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
 
