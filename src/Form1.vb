@@ -109,7 +109,7 @@ Public Class Form1
             Case "ToolBarButton3"
                 Dim writer As StreamWriter = New StreamWriter(myCoolFile)
                 For Each item As ListViewItem In ListViewEx1.Items()
-                    writer.WriteLine(item.Text & "#" & item.SubItems.Item(1).Text & "#" & item.SubItems.Item(2).Text)
+                    writer.WriteLine(Escaped(item.Text) & "#" & Escaped(item.SubItems.Item(1).Text) & "#" & Escaped(item.SubItems.Item(2).Text))
                 Next
                 writer.Close()
 
@@ -135,7 +135,7 @@ Public Class Form1
             If myvar = MsgBoxResult.Yes Then
                 Dim writer As StreamWriter = New StreamWriter(myCoolFile)
                 For Each item As ListViewItem In ListViewEx1.Items()
-                    writer.WriteLine(item.Text & "#" & item.SubItems.Item(1).Text & "#" & item.SubItems.Item(2).Text)
+                    writer.WriteLine(Escaped(item.Text) & "#" & Escaped(item.SubItems.Item(1).Text) & "#" & Escaped(item.SubItems.Item(2).Text))
                 Next
                 writer.Close()
                 
@@ -181,11 +181,13 @@ Public Class Form1
             CryptoStuff.DecryptFile(My.Settings.password, myCoolFileEncryped, myCoolFile)
             ListViewEx1.Items.Clear()
             Dim lines() As String = IO.File.ReadAllLines(myCoolFile)
+            Kill(myCoolFile)
             For Each line As String In lines
                 Dim thing() As String = line.Split("#")
-                Dim item As New ListViewItem(thing(0))
-                item.SubItems.Add(thing(1))
-                item.SubItems.Add(thing(2))
+                ReDim Preserve thing(2)
+                Dim item As New ListViewItem(Unescaped(thing(0)))
+                item.SubItems.Add(Unescaped(thing(1)))
+                item.SubItems.Add(Unescaped(thing(2)))
                 ListViewEx1.Items.Add(item)
             Next
         Else
@@ -194,9 +196,10 @@ Public Class Form1
                 Dim lines() As String = IO.File.ReadAllLines(myCoolFile)
                 For Each line As String In lines
                     Dim thing() As String = line.Split("#")
-                    Dim item As New ListViewItem(thing(0))
-                    item.SubItems.Add(thing(1))
-                    item.SubItems.Add(thing(2))
+                    ReDim Preserve thing(2)
+                    Dim item As New ListViewItem(Unescaped(thing(0)))
+                    item.SubItems.Add(Unescaped(thing(1)))
+                    item.SubItems.Add(Unescaped(thing(2)))
                     ListViewEx1.Items.Add(item)
                 Next
             End If
@@ -249,7 +252,7 @@ Public Class Form1
     Private Sub MenuItem9_Click(sender As System.Object, e As System.EventArgs) Handles MenuItem9.Click
         Dim writer As StreamWriter = New StreamWriter(myCoolFile)
         For Each item As ListViewItem In ListViewEx1.Items()
-            writer.WriteLine(item.Text & "#" & item.SubItems.Item(1).Text & "#" & item.SubItems.Item(2).Text)
+            writer.WriteLine(Escaped(item.Text) & "#" & Escaped(item.SubItems.Item(1).Text) & "#" & Escaped(item.SubItems.Item(2).Text))
         Next
         writer.Close()
         
@@ -266,7 +269,7 @@ Public Class Form1
             If myvar = MsgBoxResult.Yes Then
                 Dim writer As StreamWriter = New StreamWriter(myCoolFile)
                 For Each item As ListViewItem In ListViewEx1.Items()
-                    writer.WriteLine(item.Text & "#" & item.SubItems.Item(1).Text & "#" & item.SubItems.Item(2).Text)
+                    writer.WriteLine(Escaped(item.Text) & "#" & Escaped(item.SubItems.Item(1).Text) & "#" & Escaped(item.SubItems.Item(2).Text))
                 Next
                 writer.Close()
                 If Me.Text.EndsWith("*") Then
@@ -359,6 +362,15 @@ Public Class Form1
     Private Sub MenuItem6_Click(sender As System.Object, e As System.EventArgs) Handles MenuItem6.Click
         abt.ShowDialog(Me)
     End Sub
+
+    ' A field may hold the separator: data.txt writes % as %25 and # as %23.
+    Private Function Escaped(ByVal text As String) As String
+        Return text.Replace("%", "%25").Replace("#", "%23")
+    End Function
+
+    Private Function Unescaped(ByVal text As String) As String
+        Return Replace(Replace(text, "%23", "#"), "%25", "%")
+    End Function
 
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         upgrade.ShowDialog(Me)

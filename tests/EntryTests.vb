@@ -33,9 +33,13 @@ Public Class EntryTests
     Public Sub SaveWritesEveryRowToDataTxtAndClearsTheMark()
         Run(Sub()
                 Dim form As Info_Locker.Form1 = WithRows("a", "b")
+                form.ListViewEx1.Items(1).SubItems(1).Text = "50% of #1"
                 Answered(Sub() form.MenuItem9.PerformClick(), Closed("upgrade"))
-                Assert.Equal({"a#a value#a description", "b#b value#b description"}, File.ReadAllLines(DataFile))
+                Assert.Equal({"a#a value#a description", "b#50%25 of %231#b description"}, File.ReadAllLines(DataFile))
                 Assert.Equal("Info Locker", form.Text)
+                form.Dispose()
+                form = Unlocked()
+                Assert.Equal({"a a value a description", "b 50% of #1 b description"}, Rows(form))
                 form.Dispose()
             End Sub)
     End Sub
