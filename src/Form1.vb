@@ -1,8 +1,8 @@
 Imports System.IO
 Imports System.Security.Cryptography
 Public Class Form1
-    Dim myCoolFile As String = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData & "\data.txt"
-    Dim myCoolFileEncryped As String = My.Computer.FileSystem.SpecialDirectories.AllUsersApplicationData & "\data_sec.dat"
+    Dim dataFile As String = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData & "\data.txt"
+    Dim encryptedDataFile As String = My.Computer.FileSystem.SpecialDirectories.AllUsersApplicationData & "\data_sec.dat"
 
 
     Private Sub setsinh()
@@ -107,7 +107,7 @@ Public Class Form1
                 MsgBox("Please upgrade this to use this feature", 64, "Info Locker")
                 upgrade.ShowDialog(Me)
             Case "ToolBarButton3"
-                Dim writer As StreamWriter = New StreamWriter(myCoolFile)
+                Dim writer As StreamWriter = New StreamWriter(dataFile)
                 For Each item As ListViewItem In ListViewEx1.Items()
                     writer.WriteLine(Escaped(item.Text) & "#" & Escaped(item.SubItems.Item(1).Text) & "#" & Escaped(item.SubItems.Item(2).Text))
                 Next
@@ -131,37 +131,37 @@ Public Class Form1
     Private Sub Form1_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Me.Text.EndsWith("*") Then
             e.Cancel = True
-            Dim myvar As MsgBoxResult = MsgBox("Do you want to save changes?", 35, "Info Locker")
-            If myvar = MsgBoxResult.Yes Then
-                Dim writer As StreamWriter = New StreamWriter(myCoolFile)
+            Dim answer As MsgBoxResult = MsgBox("Do you want to save changes?", 35, "Info Locker")
+            If answer = MsgBoxResult.Yes Then
+                Dim writer As StreamWriter = New StreamWriter(dataFile)
                 For Each item As ListViewItem In ListViewEx1.Items()
                     writer.WriteLine(Escaped(item.Text) & "#" & Escaped(item.SubItems.Item(1).Text) & "#" & Escaped(item.SubItems.Item(2).Text))
                 Next
                 writer.Close()
                 
                 upgrade.ShowDialog(Me)
-                CryptoStuff.EncryptFile(My.Settings.password, myCoolFile, myCoolFileEncryped)
-                Kill(myCoolFile)
+                CryptoStuff.EncryptFile(My.Settings.password, dataFile, encryptedDataFile)
+                Kill(dataFile)
                 If Me.Text.EndsWith("*") Then
                     Me.Text = "Info Locker"
                 End If
                 End
-            ElseIf myvar = MsgBoxResult.No Then
+            ElseIf answer = MsgBoxResult.No Then
 
                 upgrade.ShowDialog(Me)
-                If File.Exists(myCoolFile) Then
-                    CryptoStuff.EncryptFile(My.Settings.password, myCoolFile, myCoolFileEncryped)
-                    Kill(myCoolFile)
+                If File.Exists(dataFile) Then
+                    CryptoStuff.EncryptFile(My.Settings.password, dataFile, encryptedDataFile)
+                    Kill(dataFile)
                 End If
                 End
-            ElseIf myvar = MsgBoxResult.Cancel Then
+            ElseIf answer = MsgBoxResult.Cancel Then
 
             End If
             
         Else
-            If File.Exists(myCoolFile) Then
-                CryptoStuff.EncryptFile(My.Settings.password, myCoolFile, myCoolFileEncryped)
-                Kill(myCoolFile)
+            If File.Exists(dataFile) Then
+                CryptoStuff.EncryptFile(My.Settings.password, dataFile, encryptedDataFile)
+                Kill(dataFile)
                 End
             End If
             End
@@ -177,29 +177,29 @@ Public Class Form1
             confirmation.ShowDialog()
         End If
 
-        If File.Exists(myCoolFileEncryped) Then
-            CryptoStuff.DecryptFile(My.Settings.password, myCoolFileEncryped, myCoolFile)
+        If File.Exists(encryptedDataFile) Then
+            CryptoStuff.DecryptFile(My.Settings.password, encryptedDataFile, dataFile)
             ListViewEx1.Items.Clear()
-            Dim lines() As String = IO.File.ReadAllLines(myCoolFile)
-            Kill(myCoolFile)
+            Dim lines() As String = IO.File.ReadAllLines(dataFile)
+            Kill(dataFile)
             For Each line As String In lines
-                Dim thing() As String = line.Split("#")
-                ReDim Preserve thing(2)
-                Dim item As New ListViewItem(Unescaped(thing(0)))
-                item.SubItems.Add(Unescaped(thing(1)))
-                item.SubItems.Add(Unescaped(thing(2)))
+                Dim fields() As String = line.Split("#")
+                ReDim Preserve fields(2)
+                Dim item As New ListViewItem(Unescaped(fields(0)))
+                item.SubItems.Add(Unescaped(fields(1)))
+                item.SubItems.Add(Unescaped(fields(2)))
                 ListViewEx1.Items.Add(item)
             Next
         Else
             ListViewEx1.Items.Clear()
-            If File.Exists(myCoolFile) Then
-                Dim lines() As String = IO.File.ReadAllLines(myCoolFile)
+            If File.Exists(dataFile) Then
+                Dim lines() As String = IO.File.ReadAllLines(dataFile)
                 For Each line As String In lines
-                    Dim thing() As String = line.Split("#")
-                    ReDim Preserve thing(2)
-                    Dim item As New ListViewItem(Unescaped(thing(0)))
-                    item.SubItems.Add(Unescaped(thing(1)))
-                    item.SubItems.Add(Unescaped(thing(2)))
+                    Dim fields() As String = line.Split("#")
+                    ReDim Preserve fields(2)
+                    Dim item As New ListViewItem(Unescaped(fields(0)))
+                    item.SubItems.Add(Unescaped(fields(1)))
+                    item.SubItems.Add(Unescaped(fields(2)))
                     ListViewEx1.Items.Add(item)
                 Next
             End If
@@ -250,7 +250,7 @@ Public Class Form1
     End Sub
 
     Private Sub MenuItem9_Click(sender As System.Object, e As System.EventArgs) Handles MenuItem9.Click
-        Dim writer As StreamWriter = New StreamWriter(myCoolFile)
+        Dim writer As StreamWriter = New StreamWriter(dataFile)
         For Each item As ListViewItem In ListViewEx1.Items()
             writer.WriteLine(Escaped(item.Text) & "#" & Escaped(item.SubItems.Item(1).Text) & "#" & Escaped(item.SubItems.Item(2).Text))
         Next
@@ -265,9 +265,9 @@ Public Class Form1
     
     Private Sub MenuItem14_Click(sender As System.Object, e As System.EventArgs) Handles MenuItem14.Click
         If Me.Text.EndsWith("*") Then
-            Dim myvar As MsgBoxResult = MsgBox("Do you want to save changes?", 35, "Info Locker")
-            If myvar = MsgBoxResult.Yes Then
-                Dim writer As StreamWriter = New StreamWriter(myCoolFile)
+            Dim answer As MsgBoxResult = MsgBox("Do you want to save changes?", 35, "Info Locker")
+            If answer = MsgBoxResult.Yes Then
+                Dim writer As StreamWriter = New StreamWriter(dataFile)
                 For Each item As ListViewItem In ListViewEx1.Items()
                     writer.WriteLine(Escaped(item.Text) & "#" & Escaped(item.SubItems.Item(1).Text) & "#" & Escaped(item.SubItems.Item(2).Text))
                 Next
@@ -276,10 +276,10 @@ Public Class Form1
                     Me.Text = "Info Locker"
                 End If
                 Me.Close()
-            ElseIf myvar = MsgBoxResult.No Then
+            ElseIf answer = MsgBoxResult.No Then
                 Me.Text = "Info Locker"
                 Me.Close()
-            ElseIf myvar = MsgBoxResult.Cancel Then
+            ElseIf answer = MsgBoxResult.Cancel Then
 
             End If
 
