@@ -104,7 +104,7 @@ Public Class Form1
             Case "ToolBarButton1"
                 addnew.ShowDialog(Me)
             Case "ToolBarButton2"
-                MsgBox("Please upgrade this to use this feature", 64, "Info Locker")
+                MsgBox("Please upgrade this to use this feature", MsgBoxStyle.Information, "Info Locker")
                 upgrade.ShowDialog(Me)
             Case "ToolBarButton3"
                 Dim writer As StreamWriter = New StreamWriter(dataFile)
@@ -131,7 +131,7 @@ Public Class Form1
     Private Sub Form1_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Me.Text.EndsWith("*") Then
             e.Cancel = True
-            Dim answer As MsgBoxResult = MsgBox("Do you want to save changes?", 35, "Info Locker")
+            Dim answer As MsgBoxResult = MsgBox("Do you want to save changes?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question, "Info Locker")
             If answer = MsgBoxResult.Yes Then
                 Dim writer As StreamWriter = New StreamWriter(dataFile)
                 For Each item As ListViewItem In ListViewEx1.Items()
@@ -230,7 +230,7 @@ Public Class Form1
         If My.Settings.password = "" Then
             newpass.ShowDialog(Me)
         Else
-            MsgBox("Already encrypted! Check settings to change encryption settings.", 64, "Info Locker")
+            MsgBox("Already encrypted! Check settings to change encryption settings.", MsgBoxStyle.Information, "Info Locker")
         End If
 
     End Sub
@@ -265,7 +265,7 @@ Public Class Form1
     
     Private Sub MenuItem14_Click(sender As System.Object, e As System.EventArgs) Handles MenuItem14.Click
         If Me.Text.EndsWith("*") Then
-            Dim answer As MsgBoxResult = MsgBox("Do you want to save changes?", 35, "Info Locker")
+            Dim answer As MsgBoxResult = MsgBox("Do you want to save changes?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question, "Info Locker")
             If answer = MsgBoxResult.Yes Then
                 Dim writer As StreamWriter = New StreamWriter(dataFile)
                 For Each item As ListViewItem In ListViewEx1.Items()

@@ -8,7 +8,7 @@ Public Class confirmation
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()
         Else
-            MsgBox("Wrong password! Please try again.", 16, "Info Locker")
+            MsgBox("Wrong password! Please try again.", MsgBoxStyle.Critical, "Info Locker")
             TextBox1.Clear()
         End If
     End Sub

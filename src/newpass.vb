@@ -4,7 +4,7 @@
 Public Class newpass
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         If TextBox1.Text = "" Or TextBox1.Text <> TextBox2.Text Then
-            MsgBox("The passwords are empty or do not match. Please type them again.", 48, "Info Locker")
+            MsgBox("The passwords are empty or do not match. Please type them again.", MsgBoxStyle.Exclamation, "Info Locker")
         Else
             My.Settings.password = TextBox1.Text
             My.Settings.Save()
