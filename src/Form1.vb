@@ -162,15 +162,13 @@ Public Class Form1
             If File.Exists(dataFile) Then
                 CryptoStuff.EncryptFile(My.Settings.password, dataFile, encryptedDataFile)
                 Kill(dataFile)
-                End
             End If
-            End
             End
         End If
     End Sub
 
     Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        If My.Settings.password = ("") Then
+        If My.Settings.password = "" Then
             newpass.ShowDialog()
 
         Else
